@@ -42,7 +42,7 @@ Public Class AntivirusTests
     End Sub
 
     <Fact>
-    Public Sub OpenFileResetsAttributesAndPreviewsTheFile()
+    Public Sub OpenFileResetsTheSelectedFilesAttributes()
         Dim usb As New Stick()
         Dim file As String = Path.Combine(usb.Root, "sub/y.vbs")
         Ui.Run(Sub()
