@@ -4,8 +4,8 @@ Imports VB = Microsoft.VisualBasic
 Imports Microsoft.VisualBasic.FileIO
 
 ''' <summary>
-''' Main window. drv holds the drive root being checked, and every file action below rescans that
-''' root into tv.
+''' Main window. drvs holds the removable drive roots, in the order dtv lists them, and every file
+''' action below rescans each of them into tv, with drv as the root being checked.
 ''' </summary>
 Public Class Form1
     Public valu As Object
@@ -13,6 +13,7 @@ Public Class Form1
     Public valu1 As String
 
     Public drv As String
+    Public drvs As New List(Of String)
     ''' <summary>
     ''' The drive list is read once, when the form is constructed.
     ''' </summary>
@@ -34,12 +35,14 @@ Public Class Form1
     Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click
         tv.Nodes.Clear()
         WebBrowser1.Refresh()
-        sdrv.scnDr_exe(drv)
-        sdrv.scnDr_com(drv)
-        sdrv.scnDr_bat(drv)
-        sdrv.scnDr_cmd(drv)
-        sdrv.scnDr_vbs(drv)
-        sdrv.scnDr_inf(drv)
+        For Each drv In drvs
+            sdrv.scnDr_exe(drv)
+            sdrv.scnDr_com(drv)
+            sdrv.scnDr_bat(drv)
+            sdrv.scnDr_cmd(drv)
+            sdrv.scnDr_vbs(drv)
+            sdrv.scnDr_inf(drv)
+        Next
     End Sub
 
 
@@ -69,22 +72,24 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim avf As String = "autorun.inf" 'file name that needs to be deleted from the drive
-        ' drv is joined to the file name with no separator, so it must end in one, e.g. "E:\"
-        ' gives "E:\autorun.inf".
-        If Not My.Computer.FileSystem.FileExists(drv + avf) Then
-            MsgBox("No Virus found")
-            Exit Sub
-        End If
+        For Each drv In drvs
+            ' drv is joined to the file name with no separator, so it must end in one, e.g. "E:\"
+            ' gives "E:\autorun.inf".
+            If Not My.Computer.FileSystem.FileExists(drv + avf) Then
+                MsgBox("No Virus found")
+                Continue For
+            End If
 
-        ' Attributes are cleared before deleting because File.Delete throws on a read-only file.
-        If System.IO.File.GetAttributes(drv + avf) <> CType(0, System.IO.FileAttributes) Then
-            System.IO.File.SetAttributes(drv + avf, CType(0, System.IO.FileAttributes))
-            System.IO.File.Delete(drv + avf)
-        Else
-            System.IO.File.Delete(drv + avf)
-            MsgBox("No Virus found")
-        End If
-        MsgBox("Virus removed", MsgBoxStyle.Information, "File Removed")
+            ' Attributes are cleared before deleting because File.Delete throws on a read-only file.
+            If System.IO.File.GetAttributes(drv + avf) <> CType(0, System.IO.FileAttributes) Then
+                System.IO.File.SetAttributes(drv + avf, CType(0, System.IO.FileAttributes))
+                System.IO.File.Delete(drv + avf)
+            Else
+                System.IO.File.Delete(drv + avf)
+                MsgBox("No Virus found")
+            End If
+            MsgBox("Virus removed", MsgBoxStyle.Information, "File Removed")
+        Next
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If tv.Nodes.Count = 0 Then
@@ -98,6 +103,9 @@ Public Class Form1
         ContextMenuStrip1.Top = MousePosition.Y
     End Sub
     Private Sub RemoveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveToolStripMenuItem.Click
+        If tv.SelectedNode Is Nothing Then
+            Exit Sub
+        End If
         ' The node text is used as the full file path in every file call below.
         Dim result As MsgBoxResult = MsgBox("Do you really Want to delete this file" & tv.SelectedNode.Text.ToString(), MsgBoxStyle.YesNo, "Remove")
         Select Case result
@@ -113,24 +121,28 @@ Public Class Form1
                         ' The tree is rebuilt after a delete so only files still on disk are
                         ' listed.
                         tv.Nodes.Clear()
-                        sdrv.scnDr_exe(drv)
-                        sdrv.scnDr_com(drv)
-                        sdrv.scnDr_bat(drv)
-                        sdrv.scnDr_cmd(drv)
-                        sdrv.scnDr_vbs(drv)
-                        sdrv.scnDr_inf(drv)
+                        For Each drv In drvs
+                            sdrv.scnDr_exe(drv)
+                            sdrv.scnDr_com(drv)
+                            sdrv.scnDr_bat(drv)
+                            sdrv.scnDr_cmd(drv)
+                            sdrv.scnDr_vbs(drv)
+                            sdrv.scnDr_inf(drv)
+                        Next
                     Else
                         System.IO.File.SetAttributes(tv.SelectedNode.Text.ToString(), System.IO.FileAttributes.Normal) 'changing the file property to normal
                         System.IO.File.Delete(tv.SelectedNode.Text.ToString()) 'Deleting the file after changing the property
                         tv.SelectedNode.Remove() 'removing the file from the treeview
                         MsgBox("file delete")
                         tv.Nodes.Clear() 'clearing the treeview for scanning it again so that the cleared contents will not display on screen to confirm the file deletion.
-                        sdrv.scnDr_exe(drv)
-                        sdrv.scnDr_com(drv)
-                        sdrv.scnDr_bat(drv)
-                        sdrv.scnDr_cmd(drv)
-                        sdrv.scnDr_vbs(drv)
-                        sdrv.scnDr_inf(drv)
+                        For Each drv In drvs
+                            sdrv.scnDr_exe(drv)
+                            sdrv.scnDr_com(drv)
+                            sdrv.scnDr_bat(drv)
+                            sdrv.scnDr_cmd(drv)
+                            sdrv.scnDr_vbs(drv)
+                            sdrv.scnDr_inf(drv)
+                        Next
                     End If
                 Else
                     MsgBox("File Not found")
@@ -144,12 +156,14 @@ Public Class Form1
             System.IO.File.SetAttributes(tv.SelectedNode.Text.ToString(), System.IO.FileAttributes.Normal)
             WebBrowser1.Refresh()
             tv.Nodes.Clear()
-            sdrv.scnDr_exe(drv)
-            sdrv.scnDr_com(drv)
-            sdrv.scnDr_bat(drv)
-            sdrv.scnDr_cmd(drv)
-            sdrv.scnDr_vbs(drv)
-            sdrv.scnDr_inf(drv)
+            For Each drv In drvs
+                sdrv.scnDr_exe(drv)
+                sdrv.scnDr_com(drv)
+                sdrv.scnDr_bat(drv)
+                sdrv.scnDr_cmd(drv)
+                sdrv.scnDr_vbs(drv)
+                sdrv.scnDr_inf(drv)
+            Next
         Catch ex As Exception
             MsgBox("unable to set attribute to Normal")
         End Try
@@ -157,7 +171,7 @@ Public Class Form1
     End Sub
 
     Private Sub OpenFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileToolStripMenuItem.Click
-        If Not My.Computer.FileSystem.FileExists(tv.SelectedNode.Text.ToString()) Then
+        If tv.SelectedNode Is Nothing OrElse Not My.Computer.FileSystem.FileExists(tv.SelectedNode.Text.ToString()) Then
             Exit Sub
         End If
 
@@ -174,12 +188,14 @@ Public Class Form1
         sys_tray_menu.Items(1).Visible = True
         sys_tray_menu.Items(0).Visible = False
         tv.Nodes.Clear()
-        sdrv.scnDr_exe(drv)
-        sdrv.scnDr_com(drv)
-        sdrv.scnDr_bat(drv)
-        sdrv.scnDr_cmd(drv)
-        sdrv.scnDr_vbs(drv)
-        sdrv.scnDr_inf(drv)
+        For Each drv In drvs
+            sdrv.scnDr_exe(drv)
+            sdrv.scnDr_com(drv)
+            sdrv.scnDr_bat(drv)
+            sdrv.scnDr_cmd(drv)
+            sdrv.scnDr_vbs(drv)
+            sdrv.scnDr_inf(drv)
+        Next
     End Sub
 
     ''' <summary>
@@ -199,12 +215,14 @@ Public Class Form1
         sys_tray_menu.Items(0).Visible = False
         sys_tray_menu.Items(1).Visible = True
         tv.Nodes.Clear()
-        sdrv.scnDr_exe(drv)
-        sdrv.scnDr_com(drv)
-        sdrv.scnDr_bat(drv)
-        sdrv.scnDr_cmd(drv)
-        sdrv.scnDr_vbs(drv)
-        sdrv.scnDr_inf(drv)
+        For Each drv In drvs
+            sdrv.scnDr_exe(drv)
+            sdrv.scnDr_com(drv)
+            sdrv.scnDr_bat(drv)
+            sdrv.scnDr_cmd(drv)
+            sdrv.scnDr_vbs(drv)
+            sdrv.scnDr_inf(drv)
+        Next
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
@@ -214,8 +232,7 @@ Public Class Form1
 
     Private Sub dtv_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles dtv.AfterSelect
         If e.Node.IsSelected Then
-            ' This previews the drive root in drv, not the node that was clicked.
-            WebBrowser1.Navigate(drv)
+            WebBrowser1.Navigate(drvs(e.Node.Index))
         End If
     End Sub
 
@@ -234,6 +251,9 @@ Public Class Form1
     End Sub
 
     Private Sub FileInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileInfoToolStripMenuItem.Click
+        If tv.SelectedNode Is Nothing Then
+            Exit Sub
+        End If
         fileInfo.Show()
         fileInfo.TopLevel = True
         fileInfo.Activate()

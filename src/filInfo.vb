@@ -10,9 +10,8 @@ Public Class filInfo
             fileInfo.Text = myfileinfo.Name
             .tab1_filname.Text = myfileinfo.Name
             .Text = Form1.tv.SelectedNode.Text
-            ext = myfileinfo.Extension
-            ' Extension matching is case-sensitive, so ".EXE" or any unlisted extension leaves the
-            ' type label and icons unchanged.
+            ext = myfileinfo.Extension.ToLower()
+            ' Any unlisted extension leaves the type label and icons unchanged.
             If ext = ".com" Then
                 .tab1_file_type.Text = "MS DOS File (.com) "
                 .tab1_file_icon_com.Visible = True

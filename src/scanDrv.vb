@@ -27,10 +27,9 @@ Public Class scanDrv
             Else
             End If
         Catch ex As Exception
-
+            MsgBox("Error Occured! Please Close this applicationa and Reopen it again", MsgBoxStyle.Critical, "Error")
         End Try
-        ' Unlike the other scans, this returns driv unchanged, and it shows no message if an
-        ' exception ends the scan.
+        ' Unlike the other scans, this returns driv unchanged.
         Return driv
     End Function
 
@@ -129,6 +128,7 @@ Public Class scanDrv
         ' Both trees are cleared first so a repeated reload does not list drives or files twice.
         Form1.dtv.Nodes.Clear()
         Form1.tv.Nodes.Clear()
+        Form1.drvs.Clear()
         Form1.WebBrowser1.Refresh()
 
         ' With Maximum at 100, this gives an interval of 33 ms (100 / 3 = 33.3, rounded).
@@ -145,8 +145,7 @@ Public Class scanDrv
                 ' A:\ is excluded here, and every other removable drive name passes, B:\ included.
                 If Form1.valu1 <> "A:\" = True Or Form1.valu1 = "B:\" = True Then
                     Form1.dtv.Nodes.Add("( " & Form1.valu.ToString & " ) ==> " & Form1.valu1)
-                    ' When several removable drives are found, all are listed, but drv keeps only
-                    ' the last one, so only that drive is scanned.
+                    Form1.drvs.Add(Form1.valu1)
                     Form1.drv = Form1.valu1
 
 
@@ -155,14 +154,16 @@ Public Class scanDrv
             End If
         Next
 
-        ' Results are grouped by extension in this call order.
+        ' Results are grouped by drive, and within a drive by extension in this call order.
         If Form1.dtv.Nodes.Count > 0 Then
-            scnDr_exe(Form1.drv)
-            scnDr_com(Form1.drv)
-            scnDr_bat(Form1.drv)
-            scnDr_cmd(Form1.drv)
-            scnDr_vbs(Form1.drv)
-            scnDr_inf(Form1.drv)
+            For Each Form1.drv In Form1.drvs
+                scnDr_exe(Form1.drv)
+                scnDr_com(Form1.drv)
+                scnDr_bat(Form1.drv)
+                scnDr_cmd(Form1.drv)
+                scnDr_vbs(Form1.drv)
+                scnDr_inf(Form1.drv)
+            Next
 
         Else
             Form1.msmsg = "Error Occured! No Removal Drive is Found," & vbCrLf & " Please Close this application and Insert the pendrive and" & vbCrLf & " then open this application to avoid this error!"

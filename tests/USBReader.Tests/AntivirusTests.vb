@@ -9,6 +9,13 @@ Public Class AntivirusTests
         Return MyProject.Forms.Form1
     End Function
 
+    ''' <summary>Plugs in a second stick after usb.</summary>
+    Private Shared Function SecondStick(ByVal usb As Stick) As Stick
+        Dim other As New Stick()
+        Environment.SetEnvironmentVariable("USB_DRIVES", usb.Root & Path.PathSeparator & other.Root)
+        Return other
+    End Function
+
     Private Shared Function Listed(ByVal antivirus As Form1) As String()
         Return antivirus.tv.Nodes.Cast(Of TreeNode)().Select(Function(node) node.Text).ToArray()
     End Function
@@ -25,6 +32,8 @@ Public Class AntivirusTests
             Path.Combine(usb.Root, "sub/y.vbs"), usb.Add("d.inf", writable:=False)}
         usb.Add(".e.txt")
         usb.Add("f.vbs")
+        Dim other = SecondStick(usb)
+        expected = expected.Concat({Path.Combine(other.Root, ".x.exe"), Path.Combine(other.Root, "sub/y.vbs")}).ToArray()
         Ui.Run(Sub()
                    Dim antivirus = OpenAntivirus()
                    For Each reload As Action In {Sub() Exit Sub,
@@ -35,7 +44,7 @@ Public Class AntivirusTests
                                                  End Sub,
                                                  Sub() antivirus.RefreshToolStripMenuItem.PerformClick()}
                        reload()
-                       Assert.Equal({"( Removable ) ==> " & usb.Root & "/"}, antivirus.dtv.Nodes.Cast(Of TreeNode)().Select(Function(node) node.Text))
+                       Assert.Equal({"( Removable ) ==> " & usb.Root & "/", "( Removable ) ==> " & other.Root & "/"}, antivirus.dtv.Nodes.Cast(Of TreeNode)().Select(Function(node) node.Text))
                        Assert.Equal(expected, Listed(antivirus))
                    Next
                End Sub)
@@ -47,6 +56,7 @@ Public Class AntivirusTests
         Dim file As String = Path.Combine(usb.Root, "sub/y.vbs")
         Ui.Run(Sub()
                    Dim antivirus = OpenAntivirus()
+                   antivirus.OpenFileToolStripMenuItem.PerformClick()
                    SelectFile(antivirus, file)
                    antivirus.OpenFileToolStripMenuItem.PerformClick()
                    Assert.Equal(FileAttributes.Normal, IO.File.GetAttributes(file))
@@ -68,11 +78,13 @@ Public Class AntivirusTests
     Public Sub DeleteVirusesRemovesAutorunInfEvenReadOnly()
         Dim usb As New Stick()
         Dim autorun As String = usb.Add("autorun.inf", writable:=False)
+        Dim other = SecondStick(usb)
         Ui.Run(Sub()
                    Dim antivirus = OpenAntivirus()
-                   Assert.Equal({"Virus removed"}, Ui.Answering(Sub() antivirus.Button1.PerformClick()))
+                   Assert.Equal({"Virus removed", "Virus removed"}, Ui.Answering(Sub() antivirus.Button1.PerformClick()))
                    Assert.False(IO.File.Exists(autorun))
-                   Assert.Equal({"No Virus found"}, Ui.Answering(Sub() antivirus.Button1.PerformClick()))
+                   Assert.False(IO.File.Exists(Path.Combine(other.Root, "autorun.inf")))
+                   Assert.Equal({"No Virus found", "No Virus found"}, Ui.Answering(Sub() antivirus.Button1.PerformClick()))
                End Sub)
     End Sub
 
@@ -85,6 +97,7 @@ Public Class AntivirusTests
         Ui.Run(Sub()
                    Dim antivirus = OpenAntivirus()
                    Dim remove As Action = Sub() antivirus.RemoveToolStripMenuItem.PerformClick()
+                   Assert.Empty(Ui.Answering(remove))
                    SelectFile(antivirus, readOnlyFile)
                    Ui.Answering(remove, DialogResult.No)
                    Assert.True(IO.File.Exists(readOnlyFile))
@@ -124,6 +137,8 @@ Public Class AntivirusTests
         Dim file As String = usb.Add("w.exe", writable:=False, size:=2048)
         Ui.Run(Sub()
                    Dim antivirus = OpenAntivirus()
+                   antivirus.FileInfoToolStripMenuItem.PerformClick()
+                   Assert.False(MyProject.Forms.fileInfo.Visible)
                    SelectFile(antivirus, file)
                    antivirus.FileInfoToolStripMenuItem.PerformClick()
                    Dim details = MyProject.Forms.fileInfo
