@@ -254,6 +254,8 @@ Public Class Form1
         If tv.SelectedNode Is Nothing Then
             Exit Sub
         End If
+        ' A window still open for another file is closed, so that Load fills a new one.
+        fileInfo.Dispose()
         fileInfo.Show()
         fileInfo.TopLevel = True
         fileInfo.Activate()

@@ -154,6 +154,11 @@ Public Class AntivirusTests
                    Assert.Equal(info.LastWriteTime.ToString, details.tab1_fil_modified.Text)
                    Assert.Equal(info.LastAccessTime.ToString, details.tab1_fil_accessed.Text)
                    Assert.Equal("ReadOnly", details.tab_filattrib.Text)
+                   Dim other As String = Path.Combine(usb.Root, "sub/y.vbs")
+                   SelectFile(antivirus, other)
+                   antivirus.FileInfoToolStripMenuItem.PerformClick()
+                   details = MyProject.Forms.fileInfo
+                   Assert.Equal(other, details.Text)
                    details.fil_info_but_close.PerformClick()
                    Assert.True(details.IsDisposed)
                End Sub)
