@@ -8,9 +8,9 @@ Imports Microsoft.VisualBasic.FileIO
 ''' action below rescans each of them into tv, with drv as the root being checked.
 ''' </summary>
 Public Class Form1
-    Public valu As Object
+    Public drvType As Object
     Public form_lod As Label
-    Public valu1 As String
+    Public drvName As String
 
     Public drv As String
     Public drvs As New List(Of String)

@@ -138,15 +138,14 @@ Public Class scanDrv
 
         For Each Drive As DriveInfo In Drives
 
-            ' A DriveType of 2 is DriveType.Removable.
-            Form1.valu = Drive.DriveType
-            Form1.valu1 = Drive.Name
-            If Form1.valu = 2 Then
+            Form1.drvType = Drive.DriveType
+            Form1.drvName = Drive.Name
+            If Form1.drvType = DriveType.Removable Then
                 ' A:\ is excluded here, and every other removable drive name passes, B:\ included.
-                If Form1.valu1 <> "A:\" = True Or Form1.valu1 = "B:\" = True Then
-                    Form1.dtv.Nodes.Add("( " & Form1.valu.ToString & " ) ==> " & Form1.valu1)
-                    Form1.drvs.Add(Form1.valu1)
-                    Form1.drv = Form1.valu1
+                If Form1.drvName <> "A:\" Or Form1.drvName = "B:\" Then
+                    Form1.dtv.Nodes.Add("( " & Form1.drvType.ToString & " ) ==> " & Form1.drvName)
+                    Form1.drvs.Add(Form1.drvName)
+                    Form1.drv = Form1.drvName
 
 
                 End If
