@@ -107,15 +107,15 @@ Public Class Form1
             Exit Sub
         End If
         ' The node text is used as the full file path in every file call below.
-        Dim result As MsgBoxResult = MsgBox("Do you really Want to delete this file" & tv.SelectedNode.Text.ToString(), MsgBoxStyle.YesNo, "Remove")
+        Dim result As MsgBoxResult = MsgBox("Do you really Want to delete this file" & tv.SelectedNode.Text, MsgBoxStyle.YesNo, "Remove")
         Select Case result
             Case MsgBoxResult.Yes
 
-                If IO.File.Exists(tv.SelectedNode.Text.ToString()) Then
+                If IO.File.Exists(tv.SelectedNode.Text) Then
                     ' A file that is not plain Normal is reset to Normal first, so read-only does
                     ' not block the delete.
-                    If System.IO.File.GetAttributes(tv.SelectedNode.Text.ToString()) = System.IO.FileAttributes.Normal Then
-                        System.IO.File.Delete(tv.SelectedNode.Text.ToString())
+                    If System.IO.File.GetAttributes(tv.SelectedNode.Text) = System.IO.FileAttributes.Normal Then
+                        System.IO.File.Delete(tv.SelectedNode.Text)
                         tv.SelectedNode.Remove()
                         MsgBox("File Deleted")
                         ' The tree is rebuilt after a delete so only files still on disk are
@@ -130,8 +130,8 @@ Public Class Form1
                             sdrv.scnDr_inf(drv)
                         Next
                     Else
-                        System.IO.File.SetAttributes(tv.SelectedNode.Text.ToString(), System.IO.FileAttributes.Normal) 'changing the file property to normal
-                        System.IO.File.Delete(tv.SelectedNode.Text.ToString()) 'Deleting the file after changing the property
+                        System.IO.File.SetAttributes(tv.SelectedNode.Text, System.IO.FileAttributes.Normal) 'changing the file property to normal
+                        System.IO.File.Delete(tv.SelectedNode.Text) 'Deleting the file after changing the property
                         tv.SelectedNode.Remove() 'removing the file from the treeview
                         MsgBox("file delete")
                         tv.Nodes.Clear() 'clearing the treeview for scanning it again so that the cleared contents will not display on screen to confirm the file deletion.
@@ -153,7 +153,7 @@ Public Class Form1
     Private Sub NormalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NormalToolStripMenuItem.Click
         ' Any failure lands in the Catch, including having no node selected.
         Try
-            System.IO.File.SetAttributes(tv.SelectedNode.Text.ToString(), System.IO.FileAttributes.Normal)
+            System.IO.File.SetAttributes(tv.SelectedNode.Text, System.IO.FileAttributes.Normal)
             WebBrowser1.Refresh()
             tv.Nodes.Clear()
             For Each drv In drvs
@@ -171,14 +171,14 @@ Public Class Form1
     End Sub
 
     Private Sub OpenFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileToolStripMenuItem.Click
-        If tv.SelectedNode Is Nothing OrElse Not My.Computer.FileSystem.FileExists(tv.SelectedNode.Text.ToString()) Then
+        If tv.SelectedNode Is Nothing OrElse Not My.Computer.FileSystem.FileExists(tv.SelectedNode.Text) Then
             Exit Sub
         End If
 
         ' Previewing a file also resets its attributes on disk, not just for the preview.
-        System.IO.File.SetAttributes(tv.SelectedNode.Text.ToString(), System.IO.FileAttributes.Normal)
+        System.IO.File.SetAttributes(tv.SelectedNode.Text, System.IO.FileAttributes.Normal)
         WebBrowser1.Refresh()
-        WebBrowser1.Navigate(tv.SelectedNode.Text.ToString())
+        WebBrowser1.Navigate(tv.SelectedNode.Text)
     End Sub
     Private Sub ShowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
