@@ -20,11 +20,8 @@ Public Class scanDrv
                     If (File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Hidden.ToString) And Not File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Directory.ToString)) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.System.ToString) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.ReadOnly.ToString) Then
                         ' Paths are added in GetFiles order, all under the root node level.
                         Form1.tv.Nodes.Add(foundFile)
-                    Else
                     End If
                 Next
-
-            Else
             End If
         Catch ex As Exception
             MsgBox("Error Occured! Please Close this applicationa and Reopen it again", MsgBoxStyle.Critical, "Error")
@@ -40,9 +37,6 @@ Public Class scanDrv
                 For Each foundFile As String In matches
                     If (File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Hidden.ToString) And Not File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Directory.ToString)) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.System.ToString) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.ReadOnly.ToString) Then
                         Form1.tv.Nodes.Add(foundFile)
-
-                    Else
-
                     End If
                 Next
             End If
@@ -60,8 +54,6 @@ Public Class scanDrv
                 For Each foundFile As String In matches
                     If (File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Hidden.ToString) And Not File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Directory.ToString)) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.System.ToString) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.ReadOnly.ToString) Then
                         Form1.tv.Nodes.Add(foundFile)
-
-                    Else
                     End If
                 Next
             End If
@@ -77,11 +69,8 @@ Public Class scanDrv
                 For Each foundFile As String In matches
                     If (File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Hidden.ToString) And Not File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Directory.ToString)) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.System.ToString) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.ReadOnly.ToString) Then
                         Form1.tv.Nodes.Add(foundFile)
-                    Else
                     End If
                 Next
-
-            Else
             End If
         Catch ex As Exception
             MsgBox("Error Occured! Please Close this applicationa and Reopen it again", MsgBoxStyle.Critical, "Error")
@@ -95,11 +84,8 @@ Public Class scanDrv
                 For Each foundFile As String In matches
                     If (File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Hidden.ToString) And Not File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Directory.ToString)) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.System.ToString) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.ReadOnly.ToString) Then
                         Form1.tv.Nodes.Add(foundFile)
-                    Else
                     End If
                 Next
-
-            Else
             End If
         Catch ex As Exception
             MsgBox("Error Occured! Please Close this applicationa and Reopen it again", MsgBoxStyle.Critical, "Error")
@@ -113,11 +99,8 @@ Public Class scanDrv
                 For Each foundFile As String In matches
                     If (File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Hidden.ToString) And Not File.GetAttributes(foundFile).ToString.Contains(FileAttribute.Directory.ToString)) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.System.ToString) Or File.GetAttributes(foundFile).ToString.Contains(FileAttribute.ReadOnly.ToString) Then
                         Form1.tv.Nodes.Add(foundFile)
-                    Else
                     End If
                 Next
-
-            Else
             End If
         Catch ex As Exception
             MsgBox("Error Occured! Please Close this applicationa and Reopen it again", MsgBoxStyle.Critical, "Error")
