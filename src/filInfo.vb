@@ -30,7 +30,7 @@ Public Class filInfo
             End If
             ' Math.Round rounds halves to even, so 2560 bytes (2.5) shows "2 KB" and 1536 bytes
             ' (1.5) shows "2 KB". Files under 512 bytes show "0 KB".
-            .tab1_fil_size.Text = Math.Round((myfileinfo.Length / 1024)).ToString & " KB"
+            .tab1_fil_size.Text = Math.Round(myfileinfo.Length / 1024).ToString & " KB"
             .tab1_fil_created.Text = myfileinfo.CreationTime.ToString
             .tab1_fil_modified.Text = myfileinfo.LastWriteTime.ToString
             .tab1_fil_accessed.Text = myfileinfo.LastAccessTime.ToString
