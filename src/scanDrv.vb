@@ -128,7 +128,6 @@ Public Class scanDrv
                 If Form1.drvName <> "A:\" Or Form1.drvName = "B:\" Then
                     Form1.dtv.Nodes.Add("( " & Form1.drvType.ToString & " ) ==> " & Form1.drvName)
                     Form1.drvs.Add(Form1.drvName)
-                    Form1.drv = Form1.drvName
 
 
                 End If
